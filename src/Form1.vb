@@ -108,7 +108,8 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If MessageBox.Show("确定要退出本系统吗", "退出", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.OK Then
-            System.Windows.Forms.Application.Exit()
+            ' The close goes on and the program ends with its main window; Application.Exit here
+            ' would raise this event again and ask once more.
         Else
             e.Cancel = True
         End If
