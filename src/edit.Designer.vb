@@ -492,7 +492,7 @@ Partial Class edit
         '
         'SqlSelectCommand1
         '
-        Me.SqlSelectCommand1.CommandText = "SELECT 姓名, 性别, 系别, 专业, 楼层号, 宿舍房间, 床位编号, 家庭住址, 入住日期, 交费情况 FROM allota" & _
+        Me.SqlSelectCommand1.CommandText = "SELECT 姓名, 性别, 系别, 专业, 楼层号, 宿舍房间, 床位编号, 家庭住址, 入住日期, 交费情况 FROM allot" & _
             "ment"
         Me.SqlSelectCommand1.Connection = Me.SqlConnection1
         '

@@ -27,8 +27,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AboutOpensAsAChildAndItsButtonClosesIt()
         Using main As Form1 = Ui.MainWindow()
-            Ui.Click(main, "about")
-            Dim child As about = main.MdiChildren.OfType(Of about)().Single()
+            Dim child = Ui.Open(Of about)(main, "about")
             Assert.True(child.Visible)
             child.SimpleButton1.PerformClick()
             Assert.Empty(main.MdiChildren.OfType(Of about)())

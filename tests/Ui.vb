@@ -28,4 +28,10 @@ Public Module Ui
         Dim named = Entries(form).Where(Function(item) item.Name = name)
         named.OrderBy(Function(item) If(TypeOf item Is ToolStripMenuItem, 0, 1)).First().PerformClick()
     End Sub
+
+    ''' <summary>Clicks an entry and returns the child window of type T that it opened.</summary>
+    Public Function Open(Of T As Form)(ByVal main As Form1, ByVal entry As String) As T
+        Click(main, entry)
+        Return main.MdiChildren.OfType(Of T)().Last()
+    End Function
 End Module
