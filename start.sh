@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Builds the program and the SQL Server stand-in, starts the stand-in in the background where port
-# 1433 is free (its data stays in dormitory.db), then starts the program; where no display is set,
-# under Xvfb with a window manager.
+# 1433 is free (its data stays in dormitory.db), then starts the program with the tool stand-ins on
+# PATH; where no display is set, under Xvfb with a window manager.
 set -euo pipefail
 cd "$(dirname "$0")"
 ./setup.sh
@@ -13,6 +13,8 @@ if ! listening; then
   for _ in $(seq 50); do listening && break; sleep 0.2; done
 fi
 exe=src/bin/Debug/net48/学生宿舍楼管理系统.exe
+# The tools menu starts Windows programs by name; their stand-ins are here.
+export PATH="$PWD/stubs/tools:$PATH"
 if [ -n "${DISPLAY:-}" ]; then
   exec mono "$exe"
 fi

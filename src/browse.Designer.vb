@@ -75,6 +75,10 @@ Partial Class browse
         Me.SimpleButton2.TabIndex = 1
         Me.SimpleButton2.Text = "关闭"
         '
+        'PrintDocument1
+        '
+        Me.PrintDocument1.DefaultPageSettings.Landscape = True
+        '
         'PrintPreviewDialog1
         '
         Me.PrintPreviewDialog1.Document = Me.PrintDocument1

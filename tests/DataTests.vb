@@ -166,6 +166,33 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub PrintingPutsTheColumnNamesAndEachRecordOnThePage()
+        StandInDatabase.Reset({}, Zhang, Li)
+        Using main As Form1 = Ui.MainWindow(), answers As New Dialogs()
+            Dim form = Ui.Open(Of browse)(main, "browse")
+            Dim pages As New Drawing.Printing.PreviewPrintController
+            form.PrintDocument1.PrintController = pages
+            form.SimpleButton1.PerformClick()
+            Assert.Single(answers.Shown)
+            Assert.Equal(3, InkLines(pages.GetPreviewPageInfo().Single().Image))
+        End Using
+    End Sub
+
+    ''' <summary>How many lines of text a page holds: runs of pixel rows with ink in them.</summary>
+    Private Shared Function InkLines(ByVal page As Image) As Integer
+        Dim bitmap As New Bitmap(page)
+        Dim lines As Integer = 0
+        Dim inLine As Boolean = False
+        For y As Integer = 0 To bitmap.Height - 1
+            Dim row As Integer = y
+            Dim ink As Boolean = Enumerable.Range(0, bitmap.Width).Any(Function(x) bitmap.GetPixel(x, row).GetBrightness() < 0.5)
+            If ink AndAlso Not inLine Then lines += 1
+            inLine = ink
+        Next
+        Return lines
+    End Function
+
+    <Fact>
     Public Sub SearchFindsByPartOfTheNameByDateAndByFloor()
         StandInDatabase.Reset({}, Zhang, Li, Wang)
         Using main As Form1 = Ui.MainWindow()

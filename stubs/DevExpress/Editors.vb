@@ -247,14 +247,19 @@ Namespace DevExpress.XtraEditors
         Public Property ButtonStyle As Controls.BorderStyles
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
 
-        ''' <summary>The caption keeps its own colour, not that of the panel around it.</summary>
+        ''' <summary>
+        ''' The caption keeps its own colour, not that of the panel around it, and the button grows
+        ''' where its caption needs more room than it was given: Mono leaves out a caption that does
+        ''' not fit.
+        ''' </summary>
         Public Sub New()
             ForeColor = SystemColors.ControlText
+            AutoSize = True
         End Sub
 
         Protected Overrides Sub OnCreateControl()
-            Appearance.ApplyTo(Me)
             MyBase.OnCreateControl()
+            Appearance.ApplyTo(Me)
         End Sub
     End Class
 
