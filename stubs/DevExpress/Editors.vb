@@ -160,7 +160,6 @@ Namespace DevExpress.XtraEditors
     Public Class TextEdit
         Inherits TextBox
 
-        Public Event EditValueChanged As EventHandler
         Public ReadOnly Property Properties As TextEditProperties
 
         Public Sub New()
@@ -175,11 +174,6 @@ Namespace DevExpress.XtraEditors
                 Text = Convert.ToString(value)
             End Set
         End Property
-
-        Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-            MyBase.OnTextChanged(e)
-            RaiseEvent EditValueChanged(Me, e)
-        End Sub
     End Class
 
     Public Class MemoExEdit
@@ -219,7 +213,6 @@ Namespace DevExpress.XtraEditors
     Public Class ComboBoxEdit
         Inherits ComboBox
 
-        Public Event EditValueChanged As EventHandler
         Public ReadOnly Property Properties As ComboBoxEditProperties
 
         Public Sub New()
@@ -234,11 +227,6 @@ Namespace DevExpress.XtraEditors
                 Text = Convert.ToString(value)
             End Set
         End Property
-
-        Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-            MyBase.OnTextChanged(e)
-            RaiseEvent EditValueChanged(Me, e)
-        End Sub
     End Class
 
     Public Class SimpleButton
