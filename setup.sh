@@ -10,8 +10,14 @@ if [ -n "$missing" ]; then
   apt-get update
   DEBIAN_FRONTEND=noninteractive apt-get install -y --no-install-recommends $missing
 fi
-pgrep -x cupsd >/dev/null || /usr/sbin/cupsd
-for _ in $(seq 50); do lpstat -r | grep -q "is running" && break; sleep 0.2; done
+# A cupsd that does not answer is stopped and started anew.
+running() { [[ "$(lpstat -r 2>/dev/null)" == *"is running"* ]]; }
+if ! running; then
+  pkill -x cupsd && sleep 1 || true
+  /usr/sbin/cupsd
+fi
+for _ in $(seq 150); do running && break; sleep 0.2; done
+running || { echo "cupsd did not start:"; tail -n 20 /var/log/cups/error_log; exit 1; }
 # What is printed on this queue lands as a PDF in ~/PDF.
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -E -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
 lpadmin -d PDF
