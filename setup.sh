@@ -13,7 +13,7 @@ fi
 # A cupsd that does not answer is stopped and started anew.
 running() { [[ "$(lpstat -r 2>/dev/null)" == *"is running"* ]]; }
 if ! running; then
-  pkill -x cupsd && sleep 1 || true
+  pkill -KILL -x cupsd && sleep 1 || true
   /usr/sbin/cupsd
 fi
 for _ in $(seq 150); do running && break; sleep 0.2; done
