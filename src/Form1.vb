@@ -5,6 +5,7 @@ Public Class Form1
     Inherits System.Windows.Forms.Form
     Private mypic As Bitmap
     Private mypicname As String
+    Private exiting As Boolean
 
     Public Sub New()
         MyBase.New()
@@ -44,6 +45,8 @@ Public Class Form1
         ' Button1 is OK, so Enter confirms the exit.
         If MessageBox.Show("确定要退出本系统吗", "退出", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.OK Then
 
+            ' Application.Exit closes this window, and Form1_Closing then asks no more.
+            exiting = True
             System.Windows.Forms.Application.Exit()
         End If
     End Sub
@@ -104,10 +107,11 @@ Public Class Form1
 
     ''' <summary>
     ''' Runs for every close of the main window, including the title-bar button; OK ends the whole
-    ''' application, Cancel keeps the window open.
+    ''' application, Cancel keeps the window open. An exit already confirmed in the menu or tool bar
+    ''' is not asked again.
     ''' </summary>
     Private Sub Form1_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        If MessageBox.Show("确定要退出本系统吗", "退出", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.OK Then
+        If exiting OrElse MessageBox.Show("确定要退出本系统吗", "退出", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.OK Then
             ' The close goes on and the program ends with its main window; Application.Exit here
             ' would raise this event again and ask once more.
         Else
@@ -130,18 +134,26 @@ Public Class Form1
             .CheckFileExists = True
             .CheckPathExists = True
             .Filter = "选择图像类型(*.bmp)|*.bmp|(*.jpg)|*.jpg|(*.gif)|*.gif"
+            .FileName = ""
             .ShowDialog()
             mypicname = .FileName
         End With
 
-        ' The dialog result is not read, so an empty FileName is the only sign that nothing was
-        ' picked.
+        ' The dialog result is not read; FileName is emptied before the dialog opens, so an empty
+        ' name is the sign that nothing was picked.
         If mypicname = "" Then
             MessageBox.Show("您没有选择图像", "提示", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
-            ' A Bitmap built from a path keeps that file open for as long as the image is in use.
-            mypic = New Bitmap(mypicname)
-            Me.BackgroundImage = mypic
+            Try
+                ' A Bitmap built from a path keeps that file open for as long as the image is in
+                ' use, so the one it replaces is disposed.
+                Dim oldpic As Bitmap = mypic
+                mypic = New Bitmap(mypicname)
+                Me.BackgroundImage = mypic
+                If Not oldpic Is Nothing Then oldpic.Dispose()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
         End If
 
     End Sub
@@ -176,6 +188,7 @@ Public Class Form1
     Private Sub BarButtonItem17_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem17.ItemClick
         If MessageBox.Show("确定要退出本系统吗", "退出", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.OK Then
 
+            exiting = True
             System.Windows.Forms.Application.Exit()
         End If
     End Sub

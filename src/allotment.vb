@@ -121,18 +121,20 @@ Public Class allotment
 
 
     ''' <summary>
-    ''' Every call opens a fresh connection; errors are shown in a message box and the function
-    ''' returns its default value, False or Nothing, instead of throwing.
+    ''' Every call opens a fresh connection and closes it again; errors are shown in a message box
+    ''' and the function returns False instead of throwing. GetSqlConnection alone hands its error
+    ''' to the caller.
     ''' </summary>
     Public Class Database
         Public Function ExecuteCommand(ByVal strSql As String) As Boolean
             Try
-                Dim sqlcon As SqlConnection = GetSqlConnection()
+                Using sqlcon As SqlConnection = GetSqlConnection()
 
-                Dim sqlcom As New SqlCommand(strSql, sqlcon)
+                    Dim sqlcom As New SqlCommand(strSql, sqlcon)
 
-                ' True only when exactly one row is affected; zero or two rows both give False.
-                Return (sqlcom.ExecuteNonQuery() = 1)
+                    ' True only when exactly one row is affected; zero or two rows both give False.
+                    Return (sqlcom.ExecuteNonQuery() = 1)
+                End Using
 
 
             Catch ex As Exception
@@ -149,12 +151,13 @@ Public Class allotment
         ''' </summary>
         Public Function ExecuteCommand(ByVal strSql As String, ByVal parameters() As SqlParameter) As Boolean
             Try
-                Dim sqlcon As SqlConnection = GetSqlConnection()
+                Using sqlcon As SqlConnection = GetSqlConnection()
 
-                Dim sqlcom As New SqlCommand(strSql, sqlcon)
-                sqlcom.Parameters.AddRange(parameters)
+                    Dim sqlcom As New SqlCommand(strSql, sqlcon)
+                    sqlcom.Parameters.AddRange(parameters)
 
-                Return (sqlcom.ExecuteNonQuery() = 1)
+                    Return (sqlcom.ExecuteNonQuery() = 1)
+                End Using
 
             Catch ex As Exception
 
@@ -166,18 +169,20 @@ Public Class allotment
 
         Public Function getCombox(ByVal combox As DevExpress.XtraEditors.ComboBoxEdit, ByVal strSql As String, ByVal id As Integer) As Boolean
             Try
-                Dim sqlcon As SqlConnection = GetSqlConnection()
-                Dim sdr As SqlDataReader = (New SqlCommand(strSql, sqlcon)).ExecuteReader()
-                ' Items are cleared only after the query runs, so a failing query leaves the old
-                ' list intact.
-                combox.Properties.Items.Clear()
+                ' Closing the connection also closes its reader, on an exception as well.
+                Using sqlcon As SqlConnection = GetSqlConnection()
+                    Dim sdr As SqlDataReader = (New SqlCommand(strSql, sqlcon)).ExecuteReader()
+                    ' Items are cleared only after the query runs, so a failing query leaves the old
+                    ' list intact.
+                    combox.Properties.Items.Clear()
 
-                While sdr.Read()
+                    While sdr.Read()
 
-                    combox.Properties.Items.Add(sdr.Item(id).ToString().Trim())
+                        combox.Properties.Items.Add(sdr.Item(id).ToString().Trim())
 
-                End While
-                sdr.Close()
+                    End While
+                    sdr.Close()
+                End Using
                 Return True
 
             Catch ex As Exception
@@ -193,12 +198,13 @@ Public Class allotment
         ''' </summary>
         Public Shared Function GetSqlConnection() As SqlConnection
             Try
-                Dim SqlCon As New SqlConnection("server=.;database=dormitory;uid=sa;pwd=")
+                Dim SqlCon As New SqlConnection(ConfigurationManager.ConnectionStrings("dormitory").ConnectionString)
                 SqlCon.Open()
                 Return SqlCon
             Catch ex As Exception
 
-                MessageBox.Show(ex.Message)
+                ' The caller shows the error, once.
+                Throw
 
             End Try
 

@@ -153,12 +153,13 @@ Partial Public Class department
         Public Function ExecuteCommand(ByVal strSql As String) As Boolean
             Try
                 Dim cmd As SqlCommand
-                Dim conn As SqlConnection = GetSqlConnection()
-                cmd = New SqlCommand(strSql, conn)
-                ' True only when exactly one row is affected, so a statement that matches no row
-                ' returns False. On an exception the message is shown and the default False is
-                ' returned.
-                ExecuteCommand = cmd.ExecuteNonQuery() = 1
+                Using conn As SqlConnection = GetSqlConnection()
+                    cmd = New SqlCommand(strSql, conn)
+                    ' True only when exactly one row is affected, so a statement that matches no row
+                    ' returns False. On an exception the message is shown and the default False is
+                    ' returned.
+                    ExecuteCommand = cmd.ExecuteNonQuery() = 1
+                End Using
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
@@ -167,17 +168,18 @@ Partial Public Class department
         Public Function ExecuteCommand(ByVal strSql As String, ByVal ParamArray parameters() As SqlParameter) As Boolean
             Try
                 Dim cmd As SqlCommand
-                Dim conn As SqlConnection = GetSqlConnection()
-                cmd = New SqlCommand(strSql, conn)
-                If Not parameters Is Nothing Then
-                    For Each p As SqlParameter In parameters
-                        cmd.Parameters.Add(p)
-                    Next
-                End If
-                ' True only when exactly one row is affected, so an update or delete whose name
-                ' matches no row reports failure. On an exception the function returns False after
-                ' its own message, and the caller then shows its failure message as well.
-                ExecuteCommand = cmd.ExecuteNonQuery() = 1
+                Using conn As SqlConnection = GetSqlConnection()
+                    cmd = New SqlCommand(strSql, conn)
+                    If Not parameters Is Nothing Then
+                        For Each p As SqlParameter In parameters
+                            cmd.Parameters.Add(p)
+                        Next
+                    End If
+                    ' True only when exactly one row is affected, so an update or delete whose name
+                    ' matches no row reports failure. On an exception the function returns False after
+                    ' its own message, and the caller then shows its failure message as well.
+                    ExecuteCommand = cmd.ExecuteNonQuery() = 1
+                End Using
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
@@ -185,17 +187,19 @@ Partial Public Class department
 
         Public Function getCombox(ByVal combox As DevExpress.XtraEditors.ComboBoxEdit, ByVal strSql As String, ByVal id As Integer) As Boolean
             Try
-                Dim conn As SqlConnection = GetSqlConnection()
-                ' The list is cleared only after the query has run, so a failed query leaves the
-                ' previous items in place.
-                Dim reader As SqlDataReader = New SqlCommand(strSql, conn).ExecuteReader()
-                combox.Properties.Items.Clear()
-                While reader.Read()
-                    ' Items are trimmed, so the names compared and sent back carry no surrounding
-                    ' spaces.
-                    combox.Properties.Items.Add(reader(id).ToString().Trim())
-                End While
-                reader.Close()
+                ' Closing the connection also closes its reader, on an exception as well.
+                Using conn As SqlConnection = GetSqlConnection()
+                    ' The list is cleared only after the query has run, so a failed query leaves the
+                    ' previous items in place.
+                    Dim reader As SqlDataReader = New SqlCommand(strSql, conn).ExecuteReader()
+                    combox.Properties.Items.Clear()
+                    While reader.Read()
+                        ' Items are trimmed, so the names compared and sent back carry no surrounding
+                        ' spaces.
+                        combox.Properties.Items.Add(reader(id).ToString().Trim())
+                    End While
+                    reader.Close()
+                End Using
                 getCombox = True
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
@@ -204,13 +208,12 @@ Partial Public Class department
 
         Public Shared Function GetSqlConnection() As SqlConnection
             Try
-                Dim conn As New SqlConnection("server=.;database=dormitory;uid=sa;pwd=")
+                Dim conn As New SqlConnection(ConfigurationManager.ConnectionStrings("dormitory").ConnectionString)
                 conn.Open()
-                ' On failure this returns Nothing after the message, so the caller's later execute
-                ' throws and a second message follows.
                 GetSqlConnection = conn
             Catch ex As Exception
-                MessageBox.Show(ex.Message)
+                ' The caller shows the error, once.
+                Throw
             End Try
         End Function
     End Class

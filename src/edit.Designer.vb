@@ -469,8 +469,7 @@ Partial Class edit
         '
         'SqlConnection1
         '
-        Me.SqlConnection1.ConnectionString = "workstation id=devhost.example;packet size=4096;user id=sa;data source=""."";persi" & _
-            "st security info=False;initial catalog=dormitory"
+        Me.SqlConnection1.ConnectionString = ConfigurationManager.ConnectionStrings("dormitory").ConnectionString
         '
         'SqlInsertCommand1
         '

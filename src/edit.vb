@@ -36,9 +36,9 @@ Public Class edit
         If res = DialogResult.Yes Then
             Try
 
-                ' Rows is indexed by the binding position, so table order must match the bound
-                ' list order.
-                Me.DataSet11.allotment.Rows(Me.bm.Position).Delete()
+                ' The row is the one the binding shows, so a row still marked deleted after a failed
+                ' update does not shift which record goes.
+                CType(Me.bm.Current, DataRowView).Delete()
                 Me.SqlDataAdapter1.Update(Me.DataSet11, "allotment")
                 Me.SqlDataAdapter1.Fill(Me.DataSet11)
                 MessageBox.Show("记录删除成功")

@@ -8,6 +8,7 @@ Public Class guaji1
     Private f As guaji
 
     Public Declare Function ClipCursor Lib "user32" (ByRef Rect As Rectangle) As Integer
+    Public Declare Function ClipCursor Lib "user32" (ByVal Rect As IntPtr) As Integer
 
     Public Function instend(ByVal fr As Form)
         f = fr
@@ -21,8 +22,9 @@ Public Class guaji1
             Me.key3.Text = ""
             Me.key3.Focus()
         Else
-            ' Ends the message loop of this thread, which closes this form and the hidden guaji
-            ' together.
+            ' Frees the mouse, then ends the message loop of this thread, which closes this form
+            ' and the hidden guaji together.
+            ClipCursor(IntPtr.Zero)
             Application.ExitThread()
         End If
     End Sub
@@ -37,10 +39,10 @@ Public Class guaji1
     Private Declare Function EnableWindow Lib "user32" (ByVal hWnd As Integer, ByVal aBOOL As Integer) As Integer '屏蔽任务切换
     Private Declare Function IsWindowEnabled Lib "user32" (ByVal hWnd As Integer) As Integer '任务切换状态
     Private Declare Function GetMenu Lib "user32" (ByVal hWnd As Integer) As Integer
-    Private Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, ByVal lpWindowName As String) As Long
+    Private Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, ByVal lpWindowName As String) As Integer
 
     Private Declare Function SystemParametersInfo Lib "user32" Alias "SystemParametersInfoA" _
-    (ByVal uAction As Long, ByVal uParam As Long, ByVal lpvParam As String, ByVal fuWinIni As Long) As Long
+    (ByVal uAction As Integer, ByVal uParam As Integer, ByVal lpvParam As String, ByVal fuWinIni As Integer) As Integer
     Dim TaskBarhWnd As Long
     Dim IsTaskBarEnabled, TaskBarMenuHwnd As Integer
     Private Sub guaji1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

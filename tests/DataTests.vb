@@ -4,6 +4,7 @@ Public Class DepartmentTests
     <Fact>
     Public Sub AddModifyAndDeleteDepartments()
         StandInDatabase.Reset({})
+        Dim connections As Integer = StandInDatabase.OpenConnections()
         Using main As Form1 = Ui.MainWindow(), answers As New Dialogs()
             Dim form = Ui.Open(Of department)(main, "department")
             Assert.Equal(0, form.RadioGroup1.SelectedIndex)
@@ -28,6 +29,7 @@ Public Class DepartmentTests
 
             Assert.Equal({"系别名称添加成功", "系别名称添加成功", "系别名称修改成功", "系别名称删除成功"}, answers.Shown)
             Assert.Equal({"英语系"}, StandInDatabase.Rows("select * from department").Select(Function(r) r(0)))
+            Assert.Equal(connections, StandInDatabase.OpenConnections())
         End Using
     End Sub
 
@@ -74,6 +76,7 @@ Public Class AllotmentTests
     <Fact>
     Public Sub SavesStudentsWithTheirRooms()
         StandInDatabase.Reset({"英语系", "数学系"})
+        Dim connections As Integer = StandInDatabase.OpenConnections()
         Using main As Form1 = Ui.MainWindow(), answers As New Dialogs()
             Dim form = Ui.Open(Of allotment)(main, "allotment")
             Assert.Equal({"英语系", "数学系"}, form.ComboBoxEdit2.Properties.Items.Cast(Of String)())
@@ -86,6 +89,7 @@ Public Class AllotmentTests
             Dim rows = StandInDatabase.Rows("select * from allotment")
             Assert.Equal({"张三", "男", "英语系", "英语", "3", "301", "1", "北京市海淀区", form.DateEdit1.Text, "已交"}, rows(0))
             Assert.Equal("李四", rows(1)(0))
+            Assert.Equal(connections, StandInDatabase.OpenConnections())
         End Using
     End Sub
 
@@ -151,6 +155,22 @@ Public Class RecordTests
             form.SimpleButton1.PerformClick()
             Assert.Equal({"确定要保存对此条记录的编辑吗?", "记录编辑成功", "确定要删除此条记录吗?", "记录删除成功"}, answers.Shown)
             Assert.Equal({"张三"}, StandInDatabase.Rows("select 姓名 from allotment").Select(Function(r) r(0)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAfterAFailedDeleteTakesTheRecordShown()
+        StandInDatabase.Reset({}, Zhang, Li, Wang)
+        Using main As Form1 = Ui.MainWindow(), answers As New Dialogs(DialogResult.Yes, DialogResult.OK, DialogResult.Yes)
+            Dim form = Ui.Open(Of edit)(main, "BarButtonItem2")
+            ' Someone else removes the first record, so deleting it here fails and it stays marked.
+            StandInDatabase.Reset({}, Li, Wang)
+            form.SimpleButton1.PerformClick()
+            form.last.PerformClick()
+            Assert.Equal("王三", form.TextEdit1.Text)
+            form.SimpleButton1.PerformClick()
+            Assert.Equal("李四", form.TextEdit1.Text)
+            Assert.Equal(1, form.BindingContext(form.DataSet11, "allotment").Count)
         End Using
     End Sub
 

@@ -27,6 +27,15 @@ Public NotInheritable Class StandInDatabase
         Return found
     End Function
 
+    ''' <summary>
+    ''' How many connections to the stand-in are open on this machine, as Linux lists its TCP
+    ''' sockets: a closed connection goes back to its pool and is used again, a leaked one stays.
+    ''' </summary>
+    Public Shared Function OpenConnections() As Integer
+        ' Columns: slot, local address, remote address, state; 0599 is port 1433, 01 established.
+        Return IO.File.ReadAllLines("/proc/net/tcp").Select(Function(line) line.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)).Count(Function(c) c(2).EndsWith(":0599") AndAlso c(3) = "01")
+    End Function
+
     ''' <summary>Empties both tables, then adds the departments and the students given.</summary>
     Public Shared Sub Reset(ByVal departments() As String, ParamArray students()() As String)
         Using connection As New SqlConnection("server=.;database=dormitory;uid=sa;pwd=")
