@@ -29,7 +29,7 @@ Public Class Form1
         frm.Show()
     End Sub
 
-    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles allotment.ItemClick
+    Private Sub allotment_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles allotment.ItemClick
         Dim frm As New allotment
         frm.MdiParent = Me
         frm.Show()
@@ -217,7 +217,7 @@ Public Class Form1
     ''' <summary>
     ''' Menu entry; BarButtonItem3 is the toolbar button for the same edit form.
     ''' </summary>
-    Private Sub BarButtonItem2_ItemClick_1(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
         Dim frm As New edit
         frm.MdiParent = Me
         frm.Show()
