@@ -15,7 +15,6 @@ Public Class guaji1
     End Function
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
 
-        Dim aa As Form1 = New Form1
         ' Both sides are trimmed, so leading or trailing spaces never decide a match.
         If (Trim(key3.Text) <> Trim(f.key1.Text)) Then
             MessageBox.Show("密码错误,请注意大小写并重新输入!", "错误", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -46,12 +45,10 @@ Public Class guaji1
     Dim TaskBarhWnd As Long
     Dim IsTaskBarEnabled, TaskBarMenuHwnd As Integer
     Private Sub guaji1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim jujin As Rectangle
         ' The Rectangle is passed as a RECT, so its third and fourth fields are read as the right
         ' and bottom edges, not as a size. A 362x191 form at (500,300) gives (500,300,862,491).
         Dim screenclip As Rectangle = New Rectangle(Me.Location.X, Me.Location.Y, Me.Size.Width + Me.Location.X, Me.Size.Height + Me.Location.Y)
-        jujin = screenclip
-        ClipCursor(jujin)
+        ClipCursor(screenclip)
     End Sub
     '禁用任务栏
     Public Sub DisableTaskBar()
