@@ -14,7 +14,7 @@ Public Class guaji
             Dim ljgj As guaji1 = New guaji1
             ' guaji1 reads the password from this form's key1 when unlocking, so this form is
             ' hidden rather than closed.
-            ljgj.instend(Me)
+            ljgj.setguaji(Me)
             ljgj.Show()
             Me.Hide()
         End If

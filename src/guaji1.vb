@@ -2,7 +2,7 @@ Imports System.Runtime.InteropServices
 
 Public Class guaji1
     ''' <summary>
-    ''' Must be set through instend before the unlock button is clicked, or reading f.key1 fails on
+    ''' Must be set through setguaji before the unlock button is clicked, or reading f.key1 fails on
     ''' Nothing.
     ''' </summary>
     Private f As guaji
@@ -10,9 +10,9 @@ Public Class guaji1
     Public Declare Function ClipCursor Lib "user32" (ByRef Rect As Rectangle) As Integer
     Public Declare Function ClipCursor Lib "user32" (ByVal Rect As IntPtr) As Integer
 
-    Public Function instend(ByVal fr As Form)
+    Public Sub setguaji(ByVal fr As Form)
         f = fr
-    End Function
+    End Sub
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
 
         ' Both sides are trimmed, so leading or trailing spaces never decide a match.
