@@ -32,9 +32,9 @@ Public Class guaji1
     Private Const RSP_SIMPLE_SERVICE = 1 '注册-进程隐藏
     Private Const RSP_UNREGISTER_SERVICE = 0 '取消-进程显示
 
-    Private Declare Function GetCurrentProcessId Lib "kernel32″  ()  As  Long  " ()
-    Private Declare Function GetCurrentProcess Lib "kernel32″  ()  As  Long  " ()
-    Private Declare Function RegisterServiceProcess Lib "kernel32″  (ByVal  dwProcessID  As  Long，  _  ByVal  dwType  As  Long)  As  Long  " () '进程服务
+    Private Declare Function GetCurrentProcessId Lib "kernel32" () As Integer
+    Private Declare Function GetCurrentProcess Lib "kernel32" () As Integer
+    Private Declare Function RegisterServiceProcess Lib "kernel32" (ByVal dwProcessID As Integer, ByVal dwType As Integer) As Integer '进程服务
     Private Declare Function EnableWindow Lib "user32" (ByVal hWnd As Integer, ByVal aBOOL As Integer) As Integer '屏蔽任务切换
     Private Declare Function IsWindowEnabled Lib "user32" (ByVal hWnd As Integer) As Integer '任务切换状态
     Private Declare Function GetMenu Lib "user32" (ByVal hWnd As Integer) As Integer
